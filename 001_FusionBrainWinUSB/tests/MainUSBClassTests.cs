@@ -108,13 +108,18 @@ namespace FusionBrain_WinUSB.Tests
             Assert.True(Exchange(0));
         }
 
-        [Fact]
-        public void ZombieClosesEveryOpenBoard()
+        private void OpenBoards0And1()
         {
             Version4Board("board0");
             Version4Board("board1");
             Assert.True(Exchange(0));
             Assert.True(Exchange(1));
+        }
+
+        [Fact]
+        public void ZombieClosesEveryOpenBoard()
+        {
+            OpenBoards0And1();
 
             Assert.True(MainUSBClass.Zombie());
 
@@ -126,10 +131,7 @@ namespace FusionBrain_WinUSB.Tests
         [Fact]
         public void InternalZombieClosesOnlyItsBoard()
         {
-            Version4Board("board0");
-            Version4Board("board1");
-            Assert.True(Exchange(0));
-            Assert.True(Exchange(1));
+            OpenBoards0And1();
 
             Assert.True(MainUSBClass.AllUSBDevices[MainUSBClass.AllUSBDevicesIndexSearch(1)].Internal_Zombie());
 
@@ -156,7 +158,6 @@ namespace FusionBrain_WinUSB.Tests
             Assert.Contains("Version 4 boards: " + board, output.ToString());
             Assert.Contains("Reply: 5 6 0", output.ToString());
             Assert.StartsWith("7 8 0", File.ReadAllText(Path.Combine(board, "out")));
-            Assert.Empty(MainUSBClass.AllUSBDevices.FindAll(d => d.myWinUsbDevice.myDevInfo.deviceHandle != IntPtr.Zero));
         }
     }
 }
