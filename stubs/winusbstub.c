@@ -8,7 +8,8 @@
  * board, enumerated in name order, and its path is the board's device path. A board has one
  * interrupt OUT pipe (0x01) and one interrupt IN pipe (0x81): a write stores the bytes in the file
  * "out" of the board's folder, a read answers with the bytes of its file "in"; both hold decimal
- * byte values separated by white space.
+ * byte values separated by white space. As with WinUSB, a board opens once at a time: CreateFile
+ * fails while this process still holds a handle to it.
  */
 #include <dirent.h>
 #include <limits.h>
@@ -30,7 +31,9 @@ typedef struct { int32_t PipeType; uint8_t PipeId; uint16_t MaximumPacketSize; u
 #define PIPE_IN 0x81
 
 typedef struct { int count; char **paths; } device_set; /* a SetupDiGetClassDevs list */
-typedef struct { char path[PATH_MAX]; } board;          /* a CreateFile handle, also the WinUSB handle */
+typedef struct board { char path[PATH_MAX]; struct board *next; } board; /* a CreateFile handle, also the WinUSB handle */
+
+static board *open_boards; /* the handles not closed yet */
 
 static int is_folder(const char *path)
 {
@@ -100,14 +103,20 @@ void *CreateFileA(const char *name, uint32_t access, uint32_t share, void *secur
 {
     (void)access; (void)share; (void)security; (void)disposition; (void)flags; (void)templ;
     if (!name || !is_folder(name)) return INVALID_HANDLE_VALUE; /* unplugged */
+    for (board *o = open_boards; o; o = o->next)
+        if (strcmp(o->path, name) == 0) return INVALID_HANDLE_VALUE; /* already open */
     board *b = calloc(1, sizeof *b);
     snprintf(b->path, sizeof b->path, "%s", name);
+    b->next = open_boards;
+    open_boards = b;
     return b;
 }
 
 BOOL CloseHandle(board *b)
 {
     if (!b || b == INVALID_HANDLE_VALUE) return 0;
+    for (board **o = &open_boards; *o; o = &(*o)->next)
+        if (*o == b) { *o = b->next; break; }
     free(b);
     return 1;
 }

@@ -211,9 +211,9 @@ namespace FusionBrain_WinUSB
             {
                 if (!alreadyDetected)
                 { //This HAPPENS for 1st time usage, or when Android DETACH | RE-ATTACH, to STOP Lock and Cancel IO
-                    // The stale entry is removed before a fresh one is added, so each
-                    // ExternalIndex appears at most once in AllUSBDevices.
-                    if (myIndex >= 0) { AllUSBDevices.RemoveAt(myIndex); }
+                    // The stale entry is closed and removed before a fresh one is added, so each
+                    // ExternalIndex appears at most once in AllUSBDevices and its board can open again.
+                    if (myIndex >= 0) { AllUSBDevices[myIndex].myWinUsbDevice.CloseDeviceHandle(); AllUSBDevices.RemoveAt(myIndex); }
 
                     FusionUSBDevice FusionUSBDevice_Instance = new FusionUSBDevice(Fusion_Index);
                     // The entry is added before the GUID check, so an unknown version still leaves

@@ -105,7 +105,7 @@ namespace FusionBrain_WinUSB.Tests
             Assert.False(Exchange(0));//no board to open
             Directory.Move(away, board);
 
-            Assert.True(Exchange(0));
+            Assert.True(Exchange(0));//opens only if the stale handle was closed
         }
 
         private void OpenBoards0And1()
