@@ -92,7 +92,7 @@ namespace FusionBrain_WinUSB
                 UInt32 bytesToWrite = Convert.ToUInt32(dataBuffer.Length);
                 // The read length passed in is bytesToWrite, so this starting value only matters
                 // if the read does not set lengthTransferred.
-                UInt32 lengthTransferred = Convert.ToUInt32(64); //Some more Safety Fine Tuning!
+                UInt32 lengthTransferred = 64; //Some more Safety Fine Tuning!
                 //Find my Device. This is the most important operation
                 bool Device1GUID_Found = FindMyDevice(Fusion_Index, Fusion_Version);
                 // Looked up after FindMyDevice, which can remove and re-add the entry, so an index
@@ -105,7 +105,7 @@ namespace FusionBrain_WinUSB
                     {
                         // The reply overwrites dataBuffer in place and reads as many bytes as were
                         // sent; its outcome replaces transferSucceeded through the ref argument.
-                        AllUSBDevices[myIndex].myWinUsbDevice.ReadViaInterruptTransfer(Convert.ToByte(AllUSBDevices[myIndex].myWinUsbDevice.myDevInfo.interruptInPipe),
+                        AllUSBDevices[myIndex].myWinUsbDevice.ReadViaInterruptTransfer(AllUSBDevices[myIndex].myWinUsbDevice.myDevInfo.interruptInPipe,
                                                                                         bytesToWrite, ref dataBuffer, ref lengthTransferred, ref transferSucceeded);
                     }
                     else

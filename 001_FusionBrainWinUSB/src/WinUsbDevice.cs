@@ -22,7 +22,7 @@ namespace FusionBrain_WinUSB
         private const UInt32 OPEN_EXISTING = 3;
         private const UInt32 FILE_ATTRIBUTE_NORMAL = 0x80;
         private const UInt32 FILE_FLAG_OVERLAPPED = 0x40000000;
-        private static readonly IntPtr INVALID_HANDLE_VALUE = new IntPtr(-1);
+        internal static readonly IntPtr INVALID_HANDLE_VALUE = new IntPtr(-1);
         private const Int32 UsbdPipeTypeInterrupt = 3;
 
         [StructLayout(LayoutKind.Sequential)]
